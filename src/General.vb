@@ -99,8 +99,8 @@ Public Class General
 
     Private Function EncryptCode(inputVal As String, key As String) As String
         ' // from Examples
-        Dim AES As Security.Cryptography.TripleDESCryptoServiceProvider = New Security.Cryptography.TripleDESCryptoServiceProvider()
-        Dim Hash_MD5 As New Security.Cryptography.MD5CryptoServiceProvider()
+        Dim AES As System.Security.Cryptography.TripleDESCryptoServiceProvider = New System.Security.Cryptography.TripleDESCryptoServiceProvider()
+        Dim Hash_MD5 As New System.Security.Cryptography.MD5CryptoServiceProvider()
         Try
             Dim DataToEncrypt As Byte() = Text.Encoding.ASCII.GetBytes(inputVal)
             Dim IV() As Byte = {&HF0, 3, 45, 29, 0, &H4C, &HAD, 59}

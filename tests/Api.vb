@@ -1,0 +1,27 @@
+' Calls the API as the start serves it, at the address that ./start.sh passes in API_URL.
+Module Api
+    Private ReadOnly Url As String = Environment.GetEnvironmentVariable("API_URL")
+
+    Private Function Client() As Net.WebClient
+        Return New Net.WebClient With {.Encoding = Text.Encoding.UTF8}
+    End Function
+
+    Function GetText(query As String) As String
+        Return Client().DownloadString(Url & "?" & query)
+    End Function
+
+    Function GetJson(query As String) As JObject
+        Return JObject.Parse(GetText(query))
+    End Function
+
+    Function PostForm(query As String, field As String, value As String) As JObject
+        Dim form As New Specialized.NameValueCollection From {{field, value}}
+        Return JObject.Parse(Text.Encoding.UTF8.GetString(Client().UploadValues(Url & "?" & query, form)))
+    End Function
+
+    Function PostJson(query As String, json As String) As JObject
+        Dim web = Client()
+        web.Headers(Net.HttpRequestHeader.ContentType) = "application/json"
+        Return JObject.Parse(web.UploadString(Url & "?" & query, json))
+    End Function
+End Module
