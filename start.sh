@@ -14,17 +14,18 @@ SQL_PORT=$(grep -o 'Data Source=127.0.0.1,[0-9]*' src/Web.config | cut -d, -f2)
 export API_URL=http://127.0.0.1:$HTTP_PORT/api.asmx
 
 for project in src stubs/WayBills stubs/SqlServer; do
-    dotnet build "$project" -nologo -v q -clp:ErrorsOnly
+    dotnet build "$project" -nologo -v q -clp:NoSummary
 done
 
 mkdir -p "$RUN/nginx"
 trap 'kill $(jobs -p) 2>/dev/null; wait' EXIT
+trap exit INT TERM
 
 # MariaDB, loopback only, with the demo database loaded anew.
 [ -d "$RUN/db" ] || mariadb-install-db --no-defaults --user=root --datadir="$RUN/db" \
     --auth-root-authentication-method=normal > "$RUN/db-install.log"
 mariadbd --no-defaults --user=root --datadir="$RUN/db" --socket="$RUN/db.sock" --port=$DB_PORT \
-    --bind-address=127.0.0.1 --pid-file="$RUN/db.pid" --log-error="$RUN/db.log" --skip-log-bin &
+    --bind-address=127.0.0.1 --pid-file="$RUN/db.pid" --log-error="$RUN/db.log" --skip-log-bin 2> /dev/null &
 until mariadb --socket="$RUN/db.sock" -u root -e '' 2>/dev/null; do sleep 0.5; done
 mariadb --socket="$RUN/db.sock" -u root < stubs/SqlServer/demo.sql
 

@@ -1,0 +1,30 @@
+' The procedures are those of stubs/SqlServer/demo.sql: sp_1000 lists the items, sp_1001 adds them.
+Public Class ProcedureTests
+    <Fact>
+    Public Sub AFormPostListsTheRowsItNames()
+        Dim answer = PostForm("p=1000", "Name", "Pencil")
+        Assert.True(answer.Value(Of Boolean)("Successed"), answer.Value(Of String)("Message"))
+        Dim row = Assert.Single(answer("Result"))
+        Assert.Equal("Pencil", row.Value(Of String)("Name"))
+        Assert.Equal(25, row.Value(Of Integer)("Qty"))
+    End Sub
+
+    <Fact>
+    Public Sub AJsonPostAddsRowsAndAnswersTheNewId()
+        Dim tag = Guid.NewGuid().ToString("N")
+        Dim answer = PostJson("p=1001", "{""Item"": [{""Name"": ""Ink " & tag & """, ""Qty"": 4}, {""Name"": ""საშლელი " & tag & """, ""Qty"": 7}]}")
+        Assert.True(answer.Value(Of Boolean)("Successed"), answer.Value(Of String)("Message"))
+        Dim id = Assert.Single(answer("Result")).Value(Of Integer)("ID")
+        Dim row = Assert.Single(PostForm("p=1000", "Name", "საშლელი " & tag)("Result"))
+        Assert.Equal(id, row.Value(Of Integer)("ID"))
+        Assert.Equal(7, row.Value(Of Integer)("Qty"))
+        Assert.Equal(id - 1, Assert.Single(PostForm("p=1000", "Name", "Ink " & tag)("Result")).Value(Of Integer)("ID"))
+    End Sub
+
+    <Fact>
+    Public Sub AMissingProcedureAnswersTheDatabaseError()
+        Dim answer = GetJson("p=4242")
+        Assert.False(answer.Value(Of Boolean)("Successed"))
+        Assert.Contains("sp_4242 does not exist", answer.Value(Of String)("Message"))
+    End Sub
+End Class
