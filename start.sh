@@ -14,7 +14,7 @@ SQL_PORT=$(grep -o 'Data Source=127.0.0.1,[0-9]*' src/Web.config | cut -d, -f2)
 export API_URL=http://127.0.0.1:$HTTP_PORT/api.asmx
 
 for project in src stubs/WayBills stubs/SqlServer; do
-    dotnet build "$project" -nologo -v q -clp:NoSummary
+    dotnet build "$project" -nologo -v q
 done
 
 mkdir -p "$RUN/nginx"

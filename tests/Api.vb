@@ -19,6 +19,12 @@ Module Api
         Return JObject.Parse(Text.Encoding.UTF8.GetString(Client().UploadValues(Url & "?" & query, form)))
     End Function
 
+    ' Asserts that the answer succeeded (showing its message if not) and holds exactly one row.
+    Function OnlyRow(answer As JObject) As JToken
+        Assert.True(answer.Value(Of Boolean)("Successed"), answer.Value(Of String)("Message"))
+        Return Assert.Single(answer("Result"))
+    End Function
+
     Function PostJson(query As String, json As String) As JObject
         Dim web = Client()
         web.Headers(Net.HttpRequestHeader.ContentType) = "application/json"

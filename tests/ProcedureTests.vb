@@ -2,9 +2,7 @@
 Public Class ProcedureTests
     <Fact>
     Public Sub AFormPostListsTheRowsItNames()
-        Dim answer = PostForm("p=1000", "Name", "Pencil")
-        Assert.True(answer.Value(Of Boolean)("Successed"), answer.Value(Of String)("Message"))
-        Dim row = Assert.Single(answer("Result"))
+        Dim row = OnlyRow(PostForm("p=1000", "Name", "Pencil"))
         Assert.Equal("Pencil", row.Value(Of String)("Name"))
         Assert.Equal(25, row.Value(Of Integer)("Qty"))
     End Sub
@@ -13,8 +11,7 @@ Public Class ProcedureTests
     Public Sub AJsonPostAddsRowsAndAnswersTheNewId()
         Dim tag = Guid.NewGuid().ToString("N")
         Dim answer = PostJson("p=1001", "{""Item"": [{""Name"": ""Ink " & tag & """, ""Qty"": 4}, {""Name"": ""საშლელი " & tag & """, ""Qty"": 7}]}")
-        Assert.True(answer.Value(Of Boolean)("Successed"), answer.Value(Of String)("Message"))
-        Dim id = Assert.Single(answer("Result")).Value(Of Integer)("ID")
+        Dim id = OnlyRow(answer).Value(Of Integer)("ID")
         Dim row = Assert.Single(PostForm("p=1000", "Name", "საშლელი " & tag)("Result"))
         Assert.Equal(id, row.Value(Of Integer)("ID"))
         Assert.Equal(7, row.Value(Of Integer)("Qty"))

@@ -1,9 +1,7 @@
 Public Class ServerCheckTests
     <Fact>
     Public Sub AnswersServerTimeAndConnectionInJson()
-        Dim answer = GetJson("p=0")
-        Assert.True(answer.Value(Of Boolean)("Successed"))
-        Dim row = Assert.Single(answer("Result"))
+        Dim row = OnlyRow(GetJson("p=0"))
         Assert.True(Date.TryParse(row.Value(Of String)("ServerTime"), Nothing))
         Assert.StartsWith("Data Source=", row.Value(Of String)("ConnectionString"))
     End Sub

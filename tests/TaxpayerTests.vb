@@ -2,9 +2,7 @@
 Public Class TaxpayerTests
     <Fact>
     Public Sub FindsAVatPayerByNumber()
-        Dim answer = GetJson("p=22&o=204567890")
-        Assert.True(answer.Value(Of Boolean)("Successed"), answer.Value(Of String)("Message"))
-        Dim row = Assert.Single(answer("Result"))
+        Dim row = OnlyRow(GetJson("p=22&o=204567890"))
         Assert.Equal("204567890", row.Value(Of String)("ID"))
         Assert.Equal("შპს დემო ვაჭრობა", row.Value(Of String)("Name"))
         Assert.Equal("True", row.Value(Of String)("isPayer"))
