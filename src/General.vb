@@ -48,6 +48,8 @@ Public Class General
             ObjId = Context.Request.QueryString("o").ToString
         Catch ex As Exception
         End Try
+        '// AppID from the query string, for calls without form data
+        AppID = If(Context.Request.QueryString("AppID"), String.Empty)
         '// No empty data to set XML result
         If Context.Request.QueryString("y") IsNot Nothing Then
             Select Case Context.Request.QueryString("y").ToString
@@ -174,7 +176,9 @@ Public Class General
         Try
             ret = tws.chek_service_user(My.Settings.RsNm, My.Settings.RsPw, SELER_UN_ID, S_USER_ID)
         Catch ex As Exception
+            Throw
         End Try
+        tws.Close()
 
         Return ret
     End Function
@@ -191,6 +195,7 @@ Public Class General
         End If
         isPayer = tws.is_vat_payer_tin(My.Settings.RsNm, My.Settings.RsPw, tin)
         name = tws.get_name_from_tin(My.Settings.RsNm, My.Settings.RsPw, tin).Trim
+        tws.Close()
         Return True
     End Function
 
@@ -246,9 +251,9 @@ Public Class General
     End Function
 
     Public Function GetResult() As String
-        ReadQueryString()
         Dim result As New clsResult
         Try
+            ReadQueryString()
             Select Case ProcId
                 Case 0
                     result.Result = GetOper001()
@@ -299,7 +304,7 @@ Public Class General
     End Class
 
     Private Function GetOper022() As DataTable
-        Dim tin As String = ObjId
+        Dim tin As String = Context.Request.QueryString("o")
         Dim name As String = String.Empty
         Dim ispayer As Boolean = False
         If Not GetName(tin, name, ispayer) Then
@@ -320,6 +325,9 @@ Public Class General
     Private Function ExecProc() As Object
         If ProcId < 1000 Then
             Return Nothing
+        End If
+        If Not ValidAppID() Then
+            Throw New Exception("AppID is not valid")
         End If
         If OperXml Is Nothing Then
             Dim Queryparam As SQL.Param = Nothing

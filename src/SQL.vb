@@ -226,6 +226,7 @@ Public Class SQL
                     dt.Load(reader)
                 End Using
             Catch ex As Exception
+                cmd.Connection.Close()
                 Throw ex
             End Try
             Dim retVal As Integer = 0

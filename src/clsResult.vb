@@ -36,9 +36,14 @@ Public Class clsResult
             loSerializer.Serialize(loWriter, Me)
             lsXml = loWriter.ToString()
         Catch ex As Exception
+            Successed = False
             lsMsg &= IIf(String.IsNullOrEmpty(Message), String.Empty, vbCrLf & vbCrLf) & ex.Message
         End Try
         If Not Successed Then Message = lsMsg
+        If String.IsNullOrEmpty(lsXml) AndAlso Result IsNot Nothing Then
+            Result = Nothing
+            Return ToXml()
+        End If
         Return lsXml
     End Function
 

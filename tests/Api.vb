@@ -1,6 +1,13 @@
 ' Calls the API as the start serves it, at the address that ./start.sh passes in API_URL.
 Module Api
     Private ReadOnly Url As String = Environment.GetEnvironmentVariable("API_URL")
+    ' The default of src's setting AppGUID.
+    Private Const AppGUID As String = "F4BCAC98-3E55-4ECB-A6C5-BD40C369ED69"
+
+    ' The AppID that the stored procedures ask of user 0 today.
+    Function AppID() As String
+        Return Crypto.SHA512($"{AppGUID}-000000000-{StrReverse(Date.Now.ToString("yyyyMMdd"))}")
+    End Function
 
     Private Function Client() As Net.WebClient
         Return New Net.WebClient With {.Encoding = Text.Encoding.UTF8}
@@ -15,7 +22,7 @@ Module Api
     End Function
 
     Function PostForm(query As String, field As String, value As String) As JObject
-        Dim form As New Specialized.NameValueCollection From {{field, value}}
+        Dim form As New Specialized.NameValueCollection From {{field, value}, {"AppID", AppID()}}
         Return JObject.Parse(Text.Encoding.UTF8.GetString(Client().UploadValues(Url & "?" & query, form)))
     End Function
 

@@ -10,7 +10,7 @@ Public Class ProcedureTests
     <Fact>
     Public Sub AJsonPostAddsRowsAndAnswersTheNewId()
         Dim tag = Guid.NewGuid().ToString("N")
-        Dim answer = PostJson("p=1001", "{""Item"": [{""Name"": ""Ink " & tag & """, ""Qty"": 4}, {""Name"": ""საშლელი " & tag & """, ""Qty"": 7}]}")
+        Dim answer = PostJson("p=1001&AppID=" & AppID(), "{""Item"": [{""Name"": ""Ink " & tag & """, ""Qty"": 4}, {""Name"": ""საშლელი " & tag & """, ""Qty"": 7}]}")
         Dim id = OnlyRow(answer).Value(Of Integer)("ID")
         Dim row = Assert.Single(PostForm("p=1000", "Name", "საშლელი " & tag)("Result"))
         Assert.Equal(id, row.Value(Of Integer)("ID"))
@@ -20,8 +20,15 @@ Public Class ProcedureTests
 
     <Fact>
     Public Sub AMissingProcedureAnswersTheDatabaseError()
-        Dim answer = GetJson("p=4242")
+        Dim answer = GetJson("p=4242&AppID=" & AppID())
         Assert.False(answer.Value(Of Boolean)("Successed"))
         Assert.Contains("sp_4242 does not exist", answer.Value(Of String)("Message"))
+    End Sub
+
+    <Fact>
+    Public Sub ACallWithoutAValidAppIDIsRefused()
+        Dim answer = GetJson("p=1000")
+        Assert.False(answer.Value(Of Boolean)("Successed"))
+        Assert.Equal("AppID is not valid", answer.Value(Of String)("Message"))
     End Sub
 End Class

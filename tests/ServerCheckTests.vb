@@ -17,6 +17,16 @@ Public Class ServerCheckTests
     End Sub
 
     <Fact>
+    Public Sub AnXmlAnswerThatCannotBeWrittenSaysWhy()
+        Dim table As New Data.DataTable()
+        table.Columns.Add("Name")
+        table.Rows.Add("Pen")
+        Dim answer = XDocument.Parse(New clsResult With {.Successed = True, .Result = table}.ToXml).Root
+        Assert.Equal("false", answer.Element("Successed").Value)
+        Assert.Contains("XML", answer.Element("Message").Value)
+    End Sub
+
+    <Fact>
     Public Sub OtherProceduresBelow1000AnswerNoResult()
         For Each query In {"p=101", "p=500"}
             Dim answer = GetJson(query)

@@ -9,6 +9,14 @@ Public Class TaxpayerTests
     End Sub
 
     <Fact>
+    Public Sub FindsAPersonByAPersonalNumberAsGiven()
+        Dim row = OnlyRow(GetJson("p=22&o=01008012345"))
+        Assert.Equal("01008012345", row.Value(Of String)("ID"))
+        Assert.Equal("გიორგი ბერიძე", row.Value(Of String)("Name"))
+        Assert.Equal("False", row.Value(Of String)("isPayer"))
+    End Sub
+
+    <Fact>
     Public Sub ANumberNotHeldIsNotFound()
         Dim answer = GetJson("p=22&o=111222333")
         Assert.False(answer.Value(Of Boolean)("Successed"))
