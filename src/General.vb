@@ -79,8 +79,8 @@ Public Class General
             Next
             OperData &= "</Data>"
         End If
-        '// Parameters from XML
-        If IsXmlData Then
+        '// Parameters from XML, or a form that holds only the AppID
+        If IsXmlData OrElse OperList.ContainsKey("AppID") Then
             Return True
         End If
         '// Get Stream from Input and to XML object

@@ -21,8 +21,9 @@ Module Api
         Return JObject.Parse(GetText(query))
     End Function
 
-    Function PostForm(query As String, field As String, value As String) As JObject
-        Dim form As New Specialized.NameValueCollection From {{field, value}, {"AppID", AppID()}}
+    Function PostForm(query As String, Optional field As String = Nothing, Optional value As String = Nothing) As JObject
+        Dim form As New Specialized.NameValueCollection From {{"AppID", AppID()}}
+        If field IsNot Nothing Then form.Add(field, value)
         Return JObject.Parse(Text.Encoding.UTF8.GetString(Client().UploadValues(Url & "?" & query, form)))
     End Function
 

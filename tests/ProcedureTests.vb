@@ -8,6 +8,14 @@ Public Class ProcedureTests
     End Sub
 
     <Fact>
+    Public Sub AFormPostOfTheAppIDAloneListsAllRows()
+        Dim answer = PostForm("p=1000")
+        Assert.True(answer.Value(Of Boolean)("Successed"), answer.Value(Of String)("Message"))
+        Assert.Contains("Pen", answer("Result").Select(Function(row) row.Value(Of String)("Name")))
+        Assert.Contains("Pencil", answer("Result").Select(Function(row) row.Value(Of String)("Name")))
+    End Sub
+
+    <Fact>
     Public Sub AJsonPostAddsRowsAndAnswersTheNewId()
         Dim tag = Guid.NewGuid().ToString("N")
         Dim answer = PostJson("p=1001&AppID=" & AppID(), "{""Item"": [{""Name"": ""Ink " & tag & """, ""Qty"": 4}, {""Name"": ""საშლელი " & tag & """, ""Qty"": 7}]}")
