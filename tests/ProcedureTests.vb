@@ -11,8 +11,9 @@ Public Class ProcedureTests
     Public Sub AFormPostOfTheAppIDAloneListsAllRows()
         Dim answer = PostForm("p=1000")
         Assert.True(answer.Value(Of Boolean)("Successed"), answer.Value(Of String)("Message"))
-        Assert.Contains("Pen", answer("Result").Select(Function(row) row.Value(Of String)("Name")))
-        Assert.Contains("Pencil", answer("Result").Select(Function(row) row.Value(Of String)("Name")))
+        Dim names = answer("Result").Select(Function(row) row.Value(Of String)("Name"))
+        Assert.Contains("Pen", names)
+        Assert.Contains("Pencil", names)
     End Sub
 
     <Fact>
