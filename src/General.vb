@@ -101,7 +101,7 @@ Public Class General
 
     Private Function EncryptCode(inputVal As String, key As String) As String
         ' // from Examples
-        Dim AES As System.Security.Cryptography.TripleDESCryptoServiceProvider = New System.Security.Cryptography.TripleDESCryptoServiceProvider()
+        Dim TripleDes As New System.Security.Cryptography.TripleDESCryptoServiceProvider()
         Dim Hash_MD5 As New System.Security.Cryptography.MD5CryptoServiceProvider()
         Try
             Dim DataToEncrypt As Byte() = Text.Encoding.ASCII.GetBytes(inputVal)
@@ -109,10 +109,10 @@ Public Class General
             ' Create the byte arrays for the encryption and decryption keys
             Dim KeyByte As Byte() = Hash_MD5.ComputeHash(Text.Encoding.ASCII.GetBytes(key))
             'Set the secret key for the tripleDES algorithm
-            AES.Key = KeyByte
-            AES.IV = IV
+            TripleDes.Key = KeyByte
+            TripleDes.IV = IV
             'Create the encoder
-            Dim encryptor As System.Security.Cryptography.ICryptoTransform = AES.CreateEncryptor()
+            Dim encryptor As System.Security.Cryptography.ICryptoTransform = TripleDes.CreateEncryptor()
             inputVal = Convert.ToBase64String(encryptor.TransformFinalBlock(DataToEncrypt, 0, DataToEncrypt.Length))
             Return inputVal.Replace("/", "abs").Replace("+", "plus").Replace("=", "equals")
         Catch ex As System.Security.Cryptography.CryptographicException
@@ -122,9 +122,9 @@ Public Class General
         Catch ex As Exception
             Throw ex
         Finally
-            AES.Clear()
+            TripleDes.Clear()
             Hash_MD5.Clear()
-            AES = Nothing
+            TripleDes = Nothing
             Hash_MD5 = Nothing
         End Try
     End Function
