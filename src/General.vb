@@ -160,14 +160,12 @@ Public Class General
             Return String.Empty
         End If
         Dim image = New IO.MemoryStream()
-        Dim ret As String
 
         img.Save(image, Drawing.Imaging.ImageFormat.Png)
         image.Close()
         Dim imageBytes As Byte() = image.ToArray()
         image.Dispose()
-        ret = Convert.ToBase64String(imageBytes)
-        Return ret
+        Return Convert.ToBase64String(imageBytes)
     End Function
 
     Public Function CheckUser() As Boolean
@@ -330,8 +328,7 @@ Public Class General
             Throw New Exception("AppID is not valid")
         End If
         If OperXml Is Nothing Then
-            Dim Queryparam As SQL.Param = Nothing
-            Queryparam = New SQL.Param
+            Dim Queryparam As New SQL.Param
             For Each item In OperList
                 Queryparam.Add(item.Key, item.Value)
             Next
