@@ -225,7 +225,7 @@ Public Class General
         '//
         For Each _err In dataFind
             If _err.ID = errorID Then
-                result = "ErrorID = " & errorID & Chr(13) & Chr(10) & _err.TEXT
+                result = "ErrorID = " & errorID & vbCrLf & _err.TEXT
             End If
         Next
         Return result
@@ -241,8 +241,8 @@ Public Class General
                             Key .GoodsName = node.Element("W_NAME").Value}
         Dim wayerr As String = String.Empty
         For Each way In waybill
-            wayerr &= Chr(13) & Chr(10) &
-                ErrorText(way.ERROR) & Chr(13) & Chr(10) &
+            wayerr &= vbCrLf &
+                ErrorText(way.ERROR) & vbCrLf &
                 way.BarCode & "   " & way.GoodsName
         Next
         Return err & wayerr
