@@ -254,7 +254,7 @@ Public Class General
             ReadQueryString()
             Select Case ProcId
                 Case 0
-                    result.Result = GetOper001()
+                    result.Result = GetOper000()
                 Case 22
                     result.Result = GetOper022()
                 Case 101
@@ -277,7 +277,7 @@ Public Class General
         Return _result
     End Function
 
-    Private Function GetOper001() As DataTable
+    Private Function GetOper000() As DataTable
         Dim result As DataTable = New DataTable("QueryResult")
         result.Columns.Add("ServerTime")
         result.Columns.Add("ConnectionString")
